@@ -96,10 +96,11 @@ Public Class frmBackupRestore
             ' untouched.
             Result = MessageBox.Show("Do you want to restore the Database?", "Do you?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             Dim FileName As String
-            ' InStrRev gives the 1-based position of the last backslash, which as a 0-based
+            ' InStrRev gives the 1-based position of the last path separator ("\" on Windows, "/" under
+            ' Mono on Linux, where the dialogs give such paths), which as a 0-based
             ' Substring start lands just after it. For example, "D:\bak\diary.mdb" gives 7, so the
             ' result is "diary.mdb".
-            FileName = TextBoxRestoreBackup.Text.Substring(InStrRev(TextBoxRestoreBackup.Text, "\"))
+            FileName = TextBoxRestoreBackup.Text.Substring(InStrRev(TextBoxRestoreBackup.Text, IO.Path.DirectorySeparatorChar))
 
 
             If Result = Windows.Forms.DialogResult.Yes Then

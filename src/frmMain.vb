@@ -165,9 +165,33 @@ Public Class frmMain
         Refresh_DGV()
     End Sub
 
+    ''' <summary>
+    ''' Reloads the grid and the record count after a record is added, edited or deleted.
+    ''' </summary>
+    Public Sub Refresh_DGV()
+        Dim DA As New OleDbDataAdapter("select * from UserDetails", CON)
+        Dim DT As DataTable = New DataTable("UserDetails")
+        DA.Fill(DT)
+        DGV1.DataSource = DT
+        lblCount.Text = DGV1.RowCount
+    End Sub
+
+    ''' <summary>
+    ''' Mono's grid makes new columns each time DataSource is set, where .NET keeps the bound ones, so
+    ''' the headers and the hidden ID column that frmMain_Load set are set again here.
+    ''' </summary>
+    Private Sub DGV1_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles DGV1.DataBindingComplete
+        DGV1.Columns(0).Visible = False
+        DGV1.Columns(1).HeaderText = "Account Type"
+        DGV1.Columns(2).HeaderText = "Username"
+        DGV1.Columns(3).HeaderText = "Password"
+        DGV1.Columns(4).HeaderText = "Email Address"
+        DGV1.Columns(5).HeaderText = "Email Password"
+    End Sub
+
     Private Sub checkforupdate()
-        ' The quotes keep a startup path that contains spaces as one argument.
-        Dim argument2 = Chr(34) & Application.StartupPath & "\SFUpdate.exe" & Chr(34)
+        ' Process.Start takes the file name whole, so a startup path with spaces needs no quotes.
+        Dim argument2 = Application.StartupPath & "\SFUpdate.exe"
         ' Arguments are separated by spaces: base URL, quoted app path, assembly name, four-part
         ' version, version-file URL. The name and URLs are unquoted, so none may contain spaces.
         Dim argument = "https://updates.example/passworddiary/ " & Chr(34) & apppath & Chr(34) & " " & appname & " " & appversion & " " & webversionurl

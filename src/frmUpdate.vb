@@ -1,0 +1,20 @@
+Imports System.Data.OleDb
+Public Class frmUpdate
+    Dim connStr As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Application.StartupPath & "\Data\UserDB.accdb;Jet OLEDB:Database Password=YOUR_DATABASE_PASSWORD;"
+
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        Dim CON As New OleDbConnection(connStr)
+        Dim cmd As New OleDbCommand("UPDATE UserDetails SET AccType = ?, TUsername = ?, TPassword = ?, TEmail = ?, TEPassword = ? WHERE ID = ?", CON)
+        cmd.Parameters.AddWithValue("@AccType", txtAcctype.Text)
+        cmd.Parameters.AddWithValue("@TUsername", txtUsername.Text)
+        cmd.Parameters.AddWithValue("@TPassword", txtPassword.Text)
+        cmd.Parameters.AddWithValue("@TEmail", txtEmail.Text)
+        cmd.Parameters.AddWithValue("@TEPassword", txtEPassword.Text)
+        cmd.Parameters.AddWithValue("@ID", txtID.Text)
+        CON.Open()
+        cmd.ExecuteNonQuery()
+        CON.Close()
+        frmMain.Refresh_DGV()
+        Me.Close()
+    End Sub
+End Class
