@@ -3,8 +3,8 @@ Imports Mono.Data.Sqlite
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Gives each test a fresh database beside the test runner (the program's Application.StartupPath), made from the shipped schema with
-''' two records, and answers the program's modal dialogs.
+''' Gives each test a fresh database beside the test runner, which is the program's StartupPath
+''' here, made from the shipped schema with two records, and answers the program's modal dialogs.
 ''' </summary>
 Public MustInherit Class FormTest
     Implements IDisposable
