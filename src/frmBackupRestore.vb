@@ -91,9 +91,14 @@ Public Class frmBackupRestore
 
     Private Sub ButtonRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRestore.Click
         Try
+            If TextBoxRestoreDestination.Text = "" Then
+                MessageBox.Show("Please Select Restore Destination.", "Restore", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ButtonRestoreDestination.Focus()
+                Exit Sub
+            End If
             Dim Result As Windows.Forms.DialogResult
-            ' The confirmation is asked before any path is read. Answering No leaves every file
-            ' untouched.
+            ' The confirmation is asked before the backup file's path is read. Answering No leaves
+            ' every file untouched.
             Result = MessageBox.Show("Do you want to restore the Database?", "Do you?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             Dim FileName As String
             ' InStrRev gives the 1-based position of the last path separator ("\" on Windows, "/" under
@@ -108,10 +113,11 @@ Public Class frmBackupRestore
                     Dim Overwrite As Windows.Forms.DialogResult
                     Overwrite = MessageBox.Show("This File is already exist. Do you want to replace the Database?", "Do you?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                     If Overwrite = Windows.Forms.DialogResult.Yes Then
-                        ' The old file is deleted first because the two-argument File.Copy refuses
-                        ' to replace an existing file.
+                        ' The backup is copied beside the old file first, so the old file is deleted
+                        ' only once the copy is whole, even when the backup is that file itself.
+                        IO.File.Copy(TextBoxRestoreBackup.Text, TextBoxRestoreDestination.Text & "\" & FileName & ".tmp")
                         IO.File.Delete(TextBoxRestoreDestination.Text & "\" & FileName)
-                        IO.File.Copy(TextBoxRestoreBackup.Text, TextBoxRestoreDestination.Text & "\" & FileName)
+                        IO.File.Move(TextBoxRestoreDestination.Text & "\" & FileName & ".tmp", TextBoxRestoreDestination.Text & "\" & FileName)
                     End If
                 Else
                     IO.File.Copy(TextBoxRestoreBackup.Text, TextBoxRestoreDestination.Text & "\" & FileName)

@@ -26,6 +26,14 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' Delete in the search box edits its text instead of reaching the Delete menu items' shortcut.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+        If keyData = Keys.Delete AndAlso txtFind.Focused Then Return False
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
+    ''' <summary>
     ''' KeyPreview is True, so Escape reaches the form even while the grid has focus.
     ''' </summary>
     Private Sub frmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -101,10 +109,10 @@ Public Class frmMain
 
 
     ''' <summary>
-    ''' This requires a current row. On an empty grid CurrentRow is Nothing and the first Cells call
-    ''' throws.
+    ''' This edits the current row. On an empty grid CurrentRow is Nothing and nothing opens.
     ''' </summary>
     Private Sub DataUpdate()
+        If DGV1.CurrentRow Is Nothing Then Exit Sub
         ' Show runs first, so anything frmUpdate's Load puts in these boxes is overwritten by the
         ' values below.
         frmUpdate.Show()
@@ -119,9 +127,10 @@ Public Class frmMain
 
 
     ''' <summary>
-    ''' e.RowIndex is -1 for a header double-click, and Rows(-1) throws.
+    ''' e.RowIndex is -1 for a header double-click, which opens nothing.
     ''' </summary>
     Private Sub DGV1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV1.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         frmUpdate.Show()
         frmUpdate.txtID.Text = DGV1.Rows(e.RowIndex).Cells(0).Value.ToString
         frmUpdate.txtAcctype.Text = DGV1.Rows(e.RowIndex).Cells(1).Value.ToString
@@ -134,7 +143,7 @@ Public Class frmMain
 
     ''' <summary>
     ''' This deletes only the first selected row. If no row is selected, SelectedRows(0) throws
-    ''' inside the Try and nothing is deleted.
+    ''' inside the Try, nothing is deleted and the error is shown.
     ''' </summary>
     Private Sub DataDelete()
         Dim dr As DialogResult = MessageBox.Show("Are you sure you want to Delete record?", "Record Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -155,9 +164,10 @@ Public Class frmMain
             End If
             cmd.Connection = CON
             rdr = cmd.ExecuteReader
-            cmd.ExecuteNonQuery()
             rdr.Close()
+            cmd.ExecuteNonQuery()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' This runs whether or not the delete succeeded.
             CON.Close()
@@ -178,7 +188,7 @@ Public Class frmMain
 
     ''' <summary>
     ''' Mono's grid makes new columns each time DataSource is set, where .NET keeps the bound ones, so
-    ''' the headers and the hidden ID column that frmMain_Load set are set again here.
+    ''' the headers, their fonts and the hidden ID column that frmMain_Load set are set again here.
     ''' </summary>
     Private Sub DGV1_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles DGV1.DataBindingComplete
         DGV1.Columns(0).Visible = False
@@ -187,6 +197,9 @@ Public Class frmMain
         DGV1.Columns(3).HeaderText = "Password"
         DGV1.Columns(4).HeaderText = "Email Address"
         DGV1.Columns(5).HeaderText = "Email Password"
+        For i As Integer = 1 To 5
+            DGV1.Columns(i).HeaderCell.Style.Font = New Font("Arial", 9, FontStyle.Bold)
+        Next
     End Sub
 
     Private Sub checkforupdate()
@@ -226,7 +239,7 @@ Public Class frmMain
 
     Private Sub DGV1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DGV1.MouseUp
         If e.Button = MouseButtons.Right Then
-            ContextMenuStrip1.Show(Me, e.Location)
+            ContextMenuStrip1.Show(DGV1, e.Location)
         End If
     End Sub
     Private Sub frmMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp

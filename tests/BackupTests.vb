@@ -41,6 +41,11 @@ Public Class BackupTests
     Public Sub RestoreCopiesTheBackupAndAsksBeforeReplacing()
         Dim form = OpenFromMenu()
         form.TextBoxRestoreBackup.Text = IO.Path.Combine(Folder, "diary.accdb")
+        Answer("OK")
+        form.ButtonRestore.PerformClick()
+        Assert.Equal({"Restore"}, Captions)
+        Assert.Same(form.ButtonRestoreDestination, form.ActiveControl)
+
         form.TextBoxRestoreDestination.Text = IO.Path.Combine(Folder, "to")
         Dim restored = IO.Path.Combine(Folder, "to", "diary.accdb")
         Answer("No")
@@ -55,6 +60,12 @@ Public Class BackupTests
         Answer("Yes", "No")
         form.ButtonRestore.PerformClick()
         Assert.Equal("newer", IO.File.ReadAllText(restored))
+        Answer("Yes", "Yes")
+        form.ButtonRestore.PerformClick()
+        Assert.Equal("records", IO.File.ReadAllText(restored))
+
+        ' The backup chosen is the very file it would replace.
+        form.TextBoxRestoreBackup.Text = restored
         Answer("Yes", "Yes")
         form.ButtonRestore.PerformClick()
         Assert.Equal("records", IO.File.ReadAllText(restored))

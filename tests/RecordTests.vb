@@ -77,6 +77,10 @@ Public Class RecordTests
         Assert.Equal("changed", Query("SELECT TPassword FROM UserDetails WHERE ID = 2"))
         Assert.Equal("pw1", Query("SELECT TPassword FROM UserDetails WHERE ID = 1"))
         Assert.Equal("changed", main.DGV1.Rows(1).Cells(3).Value)
+
+        main.txtFind.Text = "no such record"
+        main.EditToolStripMenuItem.PerformClick()
+        Assert.False(Shown(Of frmUpdate)())
     End Sub
 
     <Fact>
@@ -84,6 +88,11 @@ Public Class RecordTests
         SignIn("admin", "admin")
         Dim main = Forms.frmMain
         main.DGV1.Rows(0).Selected = True
+        main.txtFind.Focus()
+        Dim key = Message.Create(main.txtFind.Handle, &H100, New IntPtr(Keys.Delete), IntPtr.Zero)
+        main.txtFind.PreProcessMessage(key)
+        Assert.Empty(Captions)
+
         Answer("No")
         main.DeleteToolStripMenuItem.PerformClick()
         Assert.Equal(2L, Query("SELECT COUNT(*) FROM UserDetails"))
