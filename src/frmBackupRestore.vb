@@ -91,6 +91,12 @@ Public Class frmBackupRestore
 
     Private Sub ButtonRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRestore.Click
         Try
+            ' The inputs are checked in field order, as for a backup.
+            If TextBoxRestoreBackup.Text = "" Then
+                MessageBox.Show("Please Select Backup File.", "Restore", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ButtonRestoreBackup.Focus()
+                Exit Sub
+            End If
             If TextBoxRestoreDestination.Text = "" Then
                 MessageBox.Show("Please Select Restore Destination.", "Restore", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ButtonRestoreDestination.Focus()

@@ -40,10 +40,16 @@ Public Class BackupTests
     <Fact>
     Public Sub RestoreCopiesTheBackupAndAsksBeforeReplacing()
         Dim form = OpenFromMenu()
+        form.TextBoxRestoreDestination.Text = IO.Path.Combine(Folder, "to")
+        Answer("OK")
+        form.ButtonRestore.PerformClick()
+        Assert.Same(form.ButtonRestoreBackup, form.ActiveControl)
+
+        form.TextBoxRestoreDestination.Text = ""
         form.TextBoxRestoreBackup.Text = IO.Path.Combine(Folder, "diary.accdb")
         Answer("OK")
         form.ButtonRestore.PerformClick()
-        Assert.Equal({"Restore"}, Captions)
+        Assert.Equal({"Restore", "Restore"}, Captions)
         Assert.Same(form.ButtonRestoreDestination, form.ActiveControl)
 
         form.TextBoxRestoreDestination.Text = IO.Path.Combine(Folder, "to")
