@@ -103,8 +103,8 @@ Public Class frmBackupRestore
                 Exit Sub
             End If
             Dim Result As Windows.Forms.DialogResult
-            ' The confirmation is asked before the backup file's path is read. Answering No leaves
-            ' every file untouched.
+            ' The confirmation is asked before the file name is taken from the backup path. Answering
+            ' No leaves every file untouched.
             Result = MessageBox.Show("Do you want to restore the Database?", "Do you?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             Dim FileName As String
             ' InStrRev gives the 1-based position of the last path separator ("\" on Windows, "/" under
