@@ -312,7 +312,7 @@ Public Class frmMain
             Throw ex
         End Try
     End Function
-    Sub SearchPatients()
+    Sub SearchRecords()
         Dim cmdsearch As New OleDbCommand
         Dim rowID As Integer = 0
         Dim rdr As OleDbDataReader
