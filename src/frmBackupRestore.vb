@@ -47,13 +47,13 @@ Public Class frmBackupRestore
                 Exit Sub
             End If
 
-            Dim Exe As String
+            Dim Extension As String
             ' Takes the text after the last dot as the extension, so the backup keeps the
             ' database's format. For example, "C:\data\diary.accdb" gives "accdb".
-            Exe = TextBoxSource.Text.Substring(TextBoxSource.Text.LastIndexOf(".") + 1)
+            Extension = TextBoxSource.Text.Substring(TextBoxSource.Text.LastIndexOf(".") + 1)
             ' File.Copy without the overwrite flag throws if the target name already exists in the
             ' folder. The Catch below then shows the message and nothing is replaced.
-            IO.File.Copy(TextBoxSource.Text, TextBoxDestination.Text & "\" & TextBoxFileName.Text & "." & Exe)
+            IO.File.Copy(TextBoxSource.Text, TextBoxDestination.Text & "\" & TextBoxFileName.Text & "." & Extension)
 
             MessageBox.Show("Successfully Backup Database.", "Backup", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
