@@ -204,12 +204,12 @@ Public Class frmMain
 
     Private Sub checkforupdate()
         ' Process.Start takes the file name whole, so a startup path with spaces needs no quotes.
-        Dim argument2 = Application.StartupPath & "\SFUpdate.exe"
+        Dim updaterPath = Application.StartupPath & "\SFUpdate.exe"
         ' Arguments are separated by spaces: base URL, quoted app path, assembly name, four-part
         ' version, version-file URL. The name and URLs are unquoted, so none may contain spaces.
         Dim argument = "https://updates.example/passworddiary/ " & Chr(34) & apppath & Chr(34) & " " & appname & " " & appversion & " " & webversionurl
         ' SFUpdate.exe must sit beside the executable; Process.Start throws if it is missing.
-        Process.Start(argument2, argument)
+        Process.Start(updaterPath, argument)
 
     End Sub
 
