@@ -207,7 +207,7 @@ Public Class frmMain
         Dim updaterPath = Application.StartupPath & "\SFUpdate.exe"
         ' Arguments are separated by spaces: base URL, quoted app path, assembly name, four-part
         ' version, version-file URL. The name and URLs are unquoted, so none may contain spaces.
-        Dim argument = "https://updates.example/passworddiary/ " & Chr(34) & apppath & Chr(34) & " " & appname & " " & appversion & " " & webversionurl
+        Dim argument = "https://updates.example/passworddiary/ " & ControlChars.Quote & apppath & ControlChars.Quote & " " & appname & " " & appversion & " " & webversionurl
         ' SFUpdate.exe must sit beside the executable; Process.Start throws if it is missing.
         Process.Start(updaterPath, argument)
 
