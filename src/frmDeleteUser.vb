@@ -57,10 +57,10 @@ Public Class frmDeleteUser
         Dim index As Integer = ListView1.SelectedIndices(0)
 
         Try
-            Dim id As Integer = MsgBox("Are you sure you want to delete this User? You can't Undo", vbYesNo, "Are you sure?")
+            Dim answer As Integer = MsgBox("Are you sure you want to delete this User? You can't Undo", vbYesNo, "Are you sure?")
 
 
-            If (id = vbYes) Then
+            If (answer = vbYes) Then
                 conn.Open()
                 Dim cmd As New OleDbCommand("delete from UserLogin where ID=?", conn)
                 ' OLE DB binds parameters by position, not name. SubItems(0) is the table's first
