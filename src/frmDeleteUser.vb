@@ -57,7 +57,7 @@ Public Class frmDeleteUser
         Dim index As Integer = ListView1.SelectedIndices(0)
 
         Try
-            Dim answer As Integer = MsgBox("Are you sure you want to delete this User? You can't Undo", vbYesNo, "Are you sure?")
+            Dim answer As MsgBoxResult = MsgBox("Are you sure you want to delete this User? You can't Undo", vbYesNo, "Are you sure?")
 
 
             If (answer = vbYes) Then
