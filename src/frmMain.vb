@@ -87,7 +87,6 @@ Public Class frmMain
         lblVer.Text = "v " & Me.ProductVersion
 
         Dim SQL1 As String = "select * from UserDetails"
-        Dim DA1 As New OleDbDataAdapter(SQL1, CON)
         Dim cmd As New OleDbCommand(SQL1, CON)
         Dim rdr As OleDbDataReader
         CON.Open()
@@ -153,8 +152,6 @@ Public Class frmMain
         Try
             Dim cmd As New OleDbCommand()
             Dim rdr As OleDbDataReader
-            Dim r As DataGridViewSelectedRowCollection
-            r = DGV1.SelectedRows
             ' OLE DB binds parameters by position, so the "@ID" name is ignored and each ? takes
             ' the next parameter in the order they are added.
             cmd.CommandText = "DELETE FROM UserDetails WHERE ID = ?;"
