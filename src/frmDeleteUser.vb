@@ -19,8 +19,7 @@ Public Class frmDeleteUser
         conn = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Application.StartupPath & "\Data\UserDB.accdb;" & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
         Dim i As Integer
         Dim j As Integer
-        Dim sql As String = String.Empty
-        sql = "select * from UserLogin"
+        Dim sql As String = "select * from UserLogin"
         cmd = New OleDbCommand(sql, conn)
         da = New OleDbDataAdapter(cmd)
         ds = New DataSet
