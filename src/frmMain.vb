@@ -151,7 +151,6 @@ Public Class frmMain
         End If
         Try
             Dim cmd As New OleDbCommand()
-            Dim rdr As OleDbDataReader
             ' OLE DB binds parameters by position, so the "@ID" name is ignored and each ? takes
             ' the next parameter in the order they are added.
             cmd.CommandText = "DELETE FROM UserDetails WHERE ID = ?;"
@@ -160,8 +159,6 @@ Public Class frmMain
                 CON.Open()
             End If
             cmd.Connection = CON
-            rdr = cmd.ExecuteReader
-            rdr.Close()
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
