@@ -86,14 +86,6 @@ Public Class frmMain
 
         lblVer.Text = "v " & Me.ProductVersion
 
-        Dim SQL1 As String = "select * from UserDetails"
-        Dim cmd As New OleDbCommand(SQL1, CON)
-        Dim rdr As OleDbDataReader
-        CON.Open()
-        rdr = cmd.ExecuteReader()
-        rdr.Read()
-        CON.Close()
-
         lblDateTime.Text = Now
         lblUser.Text = frmLogin.txtUser.Text
 
